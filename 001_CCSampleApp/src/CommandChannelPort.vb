@@ -3,12 +3,15 @@ Imports System.IO.Ports
 Public Class CommandChannelPort
 
     Private Port As SerialPort
+    ' Set while an Ethernet link is open; Nothing means the serial port is the link.
+    Private Client As System.Net.Sockets.TcpClient
+    Private ClientStream As System.Net.Sockets.NetworkStream
     Private EndOfFrame As String
     Private RequestBytes() As Byte
     Private ResponseBytes() As Byte
 
     ''' <summary>
-    ''' Must be called before OpenPort, since Port is Nothing until then.
+    ''' Must be called before OpenSerialPort, since Port is Nothing until then.
     ''' </summary>
     Public Sub Construct()
 
@@ -17,7 +20,7 @@ Public Class CommandChannelPort
 
     End Sub
 
-    Public Function OpenPort(ByVal PortName As String, _
+    Public Function OpenSerialPort(ByVal PortName As String, _
     ByVal BaudRate As Integer, ByVal DataBits As Integer, _
     ByVal ParityValue As System.IO.Ports.Parity, ByVal StopBitsValue As System.IO.Ports.StopBits, _
     ByVal EndOfFrameDelimiter As String) As Boolean
@@ -32,6 +35,40 @@ Public Class CommandChannelPort
         Port.ReadTimeout = 10
         Port.WriteBufferSize = 5000
         Port.ReadBufferSize = 50000
+
+        SetEndOfFrame(EndOfFrameDelimiter)
+
+        Try
+            Port.Open()
+        Catch ex As Exception
+            MsgBox(ex.Message + vbNewLine + "Other Programs Using This Port Must Be Closed")
+            Return False
+        End Try
+
+        Return True
+
+    End Function
+
+    Public Function OpenEthernetPort(ByVal IPAddress As String, ByVal PortNumber As Integer, _
+    ByVal EndOfFrameDelimiter As String) As Boolean
+
+        SetEndOfFrame(EndOfFrameDelimiter)
+
+        Try
+            Client = New System.Net.Sockets.TcpClient(IPAddress, PortNumber)
+        Catch ex As Exception
+            Client = Nothing
+            MsgBox(ex.Message + vbNewLine + "Open Ethernet Connection Failed")
+            Return False
+        End Try
+
+        Client.NoDelay = True
+        ClientStream = Client.GetStream()
+        Return True
+
+    End Function
+
+    Private Sub SetEndOfFrame(ByVal EndOfFrameDelimiter As String)
 
         If (EndOfFrameDelimiter = "<,>") Then
             EndOfFrame = ","
@@ -55,31 +92,34 @@ Public Class CommandChannelPort
             EndOfFrame = EndOfFrameDelimiter
         End If
 
-        Try
-            Port.Open()
-        Catch ex As Exception
-            MsgBox(ex.Message + vbNewLine + "Other Programs Using This Port Must Be Closed")
-            Return False
-        End Try
-
-        Return True
-
-    End Function
+    End Sub
 
     Public Sub ClosePort()
 
-        Port.Close()
+        If Client IsNot Nothing Then
+            Client.Close()
+            Client = Nothing
+        Else
+            Port.Close()
+        End If
         EndOfFrame = ""
 
     End Sub
 
-    Public Function ProcessCommand(ByVal Request As String, ByVal HasResponse As Boolean, ByRef Response As String) As Boolean
+    Public Function ProcessCommand(ByVal Request As String, ByRef Response As String) As Boolean
 
         RequestBytes = System.Text.Encoding.UTF8.GetBytes(Request & EndOfFrame)
         ' Stale input is dropped so that an earlier reply cannot count as a frame of this one.
-        Port.DiscardInBuffer()
-        Port.DiscardOutBuffer()
-        Port.Write(RequestBytes, 0, RequestBytes.Length)
+        If Client IsNot Nothing Then
+            While Client.Available > 0
+                ClientStream.ReadByte()
+            End While
+            ClientStream.Write(RequestBytes, 0, RequestBytes.Length)
+        Else
+            Port.DiscardInBuffer()
+            Port.DiscardOutBuffer()
+            Port.Write(RequestBytes, 0, RequestBytes.Length)
+        End If
         Response = ""
 
         Dim CharIn As Char
@@ -95,7 +135,7 @@ Public Class CommandChannelPort
         ' before False is returned.
         While (Counter < 250)
 
-            NumBytesInBuffer = Port.BytesToRead
+            NumBytesInBuffer = If(Client IsNot Nothing, Client.Available, Port.BytesToRead)
             If (NumBytesInBuffer > 0) Then
                 ' The reply is capped at 50000 characters, the same size as ReadBufferSize.
                 If ((NumBytesInBuffer + Response.Length) > 50000) Then
@@ -103,7 +143,7 @@ Public Class CommandChannelPort
                 End If
                 For Index As Integer = 0 To NumBytesInBuffer - 1
                     ' Each byte becomes one Char, so multi-byte UTF-8 replies are not decoded.
-                    CharIn = Convert.ToChar(Port.ReadByte())
+                    CharIn = Convert.ToChar(If(Client IsNot Nothing, ClientStream.ReadByte(), Port.ReadByte()))
                     Response = (Response & CharIn)
                     If (Response.ToUpper.EndsWith(EndOfFrame)) Then
                         NumFramesNeeded = (NumFramesNeeded - 1)

@@ -565,7 +565,6 @@ Partial Class MainForm
         StatusLabel.Location = New System.Drawing.Point(632, 624)
         StatusLabel.Margin = New System.Windows.Forms.Padding(3, 0, 3, 15)
         StatusLabel.Name = "StatusLabel"
-        StatusLabel.Padding = New System.Windows.Forms.Padding(0, 0, 0, 5)
         StatusLabel.Size = New System.Drawing.Size(102, 18)
         StatusLabel.TabIndex = 14
         StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

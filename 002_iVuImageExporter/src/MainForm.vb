@@ -380,7 +380,7 @@ Public Class MainForm
 
     StatusLabel.Text = "Connecting..."
 
-    Dim form As New ConnectionForm()
+    Dim form As New EthernetConnectForm()
     Dim result As DialogResult
     result = form.ShowDialog()
 
@@ -391,8 +391,8 @@ Public Class MainForm
 
     ' Connect to the inspection.
     Try
-      TCPClient = New System.Net.Sockets.TcpClient(ConnectionForm.IPAddress, _
-                                                   ConnectionForm.PortNumber)
+      TCPClient = New System.Net.Sockets.TcpClient(EthernetConnectForm.IPAddress, _
+                                                   EthernetConnectForm.PortNumber)
     Catch ex As Exception
       MsgBox(ex.Message() + vbCrLf + "Open Ethernet Connection Failed")
       Return False

@@ -509,7 +509,7 @@ Public Class MainForm
 
     ''' <summary>
     ''' Shows the connection dialog, then opens a TCP connection to the address and port read from
-    ''' ConnectionForm and starts polling. If the dialog is cancelled or the connect throws, it
+    ''' EthernetConnectForm and starts polling. If the dialog is cancelled or the connect throws, it
     ''' returns False with the status back at Disconnected. The TcpClient constructor connects
     ''' synchronously, so the form waits for the connect to finish or fail.
     ''' </summary>
@@ -517,7 +517,7 @@ Public Class MainForm
         '' Display connecting to sensor Status Label
         StatusLabel.Text = "Connecting..."
 
-        Dim ConnectionDialog As New ConnectionForm
+        Dim ConnectionDialog As New EthernetConnectForm
         If (ConnectionDialog.ShowDialog() <> Windows.Forms.DialogResult.OK) Then
 
             '' revert to disconnected status
@@ -529,7 +529,7 @@ Public Class MainForm
 
         Try
             ' Attempt to connect to ip address on port pulled from connection dialog
-            TCPClient = New TcpClient(ConnectionForm.IPAddress, ConnectionForm.PortNumber)
+            TCPClient = New TcpClient(EthernetConnectForm.IPAddress, EthernetConnectForm.PortNumber)
         Catch Ex As Exception
 
             'Warn User of failed ethernet connection and return Disconnected Status
