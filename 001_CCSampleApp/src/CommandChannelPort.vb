@@ -31,7 +31,7 @@ Public Class CommandChannelPort
         Port.Parity = ParityValue
         Port.StopBits = StopBitsValue
         Port.DtrEnable = False
-        Port.DiscardNull = False
+        ' DiscardNull keeps its default, False: Mono's SerialPort throws on any assignment to it.
         Port.ReadTimeout = 10
         Port.WriteBufferSize = 5000
         Port.ReadBufferSize = 50000

@@ -73,7 +73,16 @@ Public Module Ui
         Throw New ArgumentException("No button " & Text & " on " & Owner.GetType().Name)
     End Sub
 
-    Private Iterator Function AllControls(ByVal Owner As Control) As IEnumerable(Of Control)
+    ''' <summary>
+    ''' Clicks a link as the mouse does: its Click, then its LinkClicked.
+    ''' </summary>
+    Public Sub Click(ByVal Link As LinkLabel)
+        Dim Flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(Control).GetMethod("OnClick", Flags).Invoke(Link, {EventArgs.Empty})
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Flags).Invoke(Link, {New LinkLabelLinkClickedEventArgs(Link.Links(0))})
+    End Sub
+
+    Public Iterator Function AllControls(ByVal Owner As Control) As IEnumerable(Of Control)
         For Each Child As Control In Owner.Controls
             Yield Child
             For Each Inner As Control In AllControls(Child)
