@@ -549,6 +549,9 @@ Partial Class MainForm
         Me.LabelSetBCRInputCompareMask = New System.Windows.Forms.Label
         Me.LabelGetBCRResultType = New System.Windows.Forms.Label
         Me.LinkSetBCRInputCompareMask = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
+        Me.Label96 = New System.Windows.Forms.Label
+        Me.LabelSetBCRInputBCRToolNameCompareMask = New System.Windows.Forms.Label
         Me.LabelGetBCRInputCompareData = New System.Windows.Forms.Label
         Me.Label39 = New System.Windows.Forms.Label
         Me.LinkGetBCRInputCompareData = New System.Windows.Forms.LinkLabel
@@ -580,6 +583,9 @@ Partial Class MainForm
         Me.Label76 = New System.Windows.Forms.Label
         Me.LinkGetAreaResultMaxArea = New System.Windows.Forms.LinkLabel
         Me.Label77 = New System.Windows.Forms.Label
+        Me.LinkGetAreaResultAreaToolNameCount = New System.Windows.Forms.LinkLabel
+        Me.Label340 = New System.Windows.Forms.Label
+        Me.LabelGetAreaResultAreaToolNameCount = New System.Windows.Forms.Label
         Me.ToolsBlemishTab = New System.Windows.Forms.TabPage
         Me.TextBoxBlemishResultMaxEdgeLengthToolName = New System.Windows.Forms.TextBox
         Me.Label152 = New System.Windows.Forms.Label

@@ -542,6 +542,9 @@ Partial Class MainForm
         Me.ToolsBarcodeTab.Controls.Add(Me.LinkSetBCRInputCompareData)
         Me.ToolsBarcodeTab.Controls.Add(Me.Label45)
         Me.ToolsBarcodeTab.Controls.Add(Me.LabelSetBCRInputCompareData)
+        Me.ToolsBarcodeTab.Controls.Add(Me.LinkLabel1)
+        Me.ToolsBarcodeTab.Controls.Add(Me.Label96)
+        Me.ToolsBarcodeTab.Controls.Add(Me.LabelSetBCRInputBCRToolNameCompareMask)
         Me.ToolsBarcodeTab.Location = New System.Drawing.Point(4, 22)
         Me.ToolsBarcodeTab.Name = "ToolsBarcodeTab"
         Me.ToolsBarcodeTab.Padding = New System.Windows.Forms.Padding(3)
@@ -716,6 +719,35 @@ Partial Class MainForm
         Me.LinkSetBCRInputCompareMask.TabStop = True
         Me.LinkSetBCRInputCompareMask.Text = "send"
         '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(10, 73)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(30, 13)
+        Me.LinkLabel1.TabIndex = 52
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "send"
+        '
+        'Label96
+        '
+        Me.Label96.AutoSize = True
+        Me.Label96.Location = New System.Drawing.Point(40, 73)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(19, 13)
+        Me.Label96.TabIndex = 53
+        Me.Label96.Text = ">>"
+        '
+        'LabelSetBCRInputBCRToolNameCompareMask
+        '
+        Me.LabelSetBCRInputBCRToolNameCompareMask.AutoSize = True
+        Me.LabelSetBCRInputBCRToolNameCompareMask.Font = New System.Drawing.Font("Lucida Console", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelSetBCRInputBCRToolNameCompareMask.Location = New System.Drawing.Point(61, 75)
+        Me.LabelSetBCRInputBCRToolNameCompareMask.Name = "LabelSetBCRInputBCRToolNameCompareMask"
+        Me.LabelSetBCRInputBCRToolNameCompareMask.Size = New System.Drawing.Size(273, 11)
+        Me.LabelSetBCRInputBCRToolNameCompareMask.TabIndex = 54
+        Me.LabelSetBCRInputBCRToolNameCompareMask.Text = "Set BCR_Input <BCRToolName> CompareMask"
+        '
         'LabelGetBCRInputCompareData
         '
         Me.LabelGetBCRInputCompareData.AutoSize = True
@@ -826,6 +858,9 @@ Partial Class MainForm
         Me.ToolsAreaTab.Controls.Add(Me.Label76)
         Me.ToolsAreaTab.Controls.Add(Me.LinkGetAreaResultMaxArea)
         Me.ToolsAreaTab.Controls.Add(Me.Label77)
+        Me.ToolsAreaTab.Controls.Add(Me.LinkGetAreaResultAreaToolNameCount)
+        Me.ToolsAreaTab.Controls.Add(Me.Label340)
+        Me.ToolsAreaTab.Controls.Add(Me.LabelGetAreaResultAreaToolNameCount)
         Me.ToolsAreaTab.Location = New System.Drawing.Point(4, 22)
         Me.ToolsAreaTab.Name = "ToolsAreaTab"
         Me.ToolsAreaTab.Padding = New System.Windows.Forms.Padding(3)
@@ -1031,6 +1066,35 @@ Partial Class MainForm
         Me.Label77.Size = New System.Drawing.Size(19, 13)
         Me.Label77.TabIndex = 54
         Me.Label77.Text = ">>"
+        '
+        'LinkGetAreaResultAreaToolNameCount
+        '
+        Me.LinkGetAreaResultAreaToolNameCount.AutoSize = True
+        Me.LinkGetAreaResultAreaToolNameCount.Location = New System.Drawing.Point(10, 99)
+        Me.LinkGetAreaResultAreaToolNameCount.Name = "LinkGetAreaResultAreaToolNameCount"
+        Me.LinkGetAreaResultAreaToolNameCount.Size = New System.Drawing.Size(30, 13)
+        Me.LinkGetAreaResultAreaToolNameCount.TabIndex = 72
+        Me.LinkGetAreaResultAreaToolNameCount.TabStop = True
+        Me.LinkGetAreaResultAreaToolNameCount.Text = "send"
+        '
+        'Label340
+        '
+        Me.Label340.AutoSize = True
+        Me.Label340.Location = New System.Drawing.Point(40, 99)
+        Me.Label340.Name = "Label340"
+        Me.Label340.Size = New System.Drawing.Size(19, 13)
+        Me.Label340.TabIndex = 73
+        Me.Label340.Text = ">>"
+        '
+        'LabelGetAreaResultAreaToolNameCount
+        '
+        Me.LabelGetAreaResultAreaToolNameCount.AutoSize = True
+        Me.LabelGetAreaResultAreaToolNameCount.Font = New System.Drawing.Font("Lucida Console", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelGetAreaResultAreaToolNameCount.Location = New System.Drawing.Point(61, 101)
+        Me.LabelGetAreaResultAreaToolNameCount.Name = "LabelGetAreaResultAreaToolNameCount"
+        Me.LabelGetAreaResultAreaToolNameCount.Size = New System.Drawing.Size(252, 11)
+        Me.LabelGetAreaResultAreaToolNameCount.TabIndex = 74
+        Me.LabelGetAreaResultAreaToolNameCount.Text = "Get Area_Result <AreaToolName> Count"
         '
         'ToolsBlemishTab
         '

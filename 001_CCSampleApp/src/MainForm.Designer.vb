@@ -327,6 +327,7 @@ Partial Class MainForm
     Friend WithEvents LinkGetAreaResultAreaToolNameCount As System.Windows.Forms.LinkLabel
     Friend WithEvents LabelSetBCRInputBCRToolNameCompareMask As System.Windows.Forms.Label
     Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label340 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents TextBoxAreaResultCountToolName As System.Windows.Forms.TextBox
     Friend WithEvents LabelArea_Result_Count As System.Windows.Forms.Label

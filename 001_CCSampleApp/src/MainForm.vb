@@ -91,7 +91,7 @@ Partial Public Class MainForm
     ''' asks Connection to open the port with those settings and switches the layout according to
     ''' the Boolean result.
     ''' </summary>
-    Private Sub OnClickConnectSerial(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectSerialButton.Click
+    Private Sub OnClickConnectSerial(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConnectSerialButton.Click, ConnectButton.Click
 
         ' The status text is set before the modal dialog opens, so "Connecting..." stays visible
         ' for as long as the dialog is up.

@@ -49,15 +49,25 @@ Public Module Ui
     Public Sub Answer(ByVal TypeName As String, ByVal Reply As Action(Of Form))
         Dim Poll As New Timer With {.Interval = 50}
         AddHandler Poll.Tick, Sub()
-                                  For Each Open As Form In Application.OpenForms
-                                      If Open.GetType().Name = TypeName AndAlso Open.Visible Then
-                                          Poll.Stop()
-                                          Reply(Open)
-                                          Exit For
-                                      End If
-                                  Next
+                                  Dim Open As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(
+                                      Function(Candidate) Candidate.GetType().Name = TypeName AndAlso Candidate.Visible)
+                                  If Open IsNot Nothing Then
+                                      Poll.Stop()
+                                      Reply(Open)
+                                  End If
                               End Sub
         Poll.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Once a message box is shown, keeps its text in Shown and presses its OK button.
+    ''' </summary>
+    Public Sub AnswerMessage(ByVal Shown As List(Of String))
+        Answer("MessageBoxForm", Sub(Box)
+                                     ' Mono's message box keeps its text in this field.
+                                     Shown.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
+                                     Press(Box, "OK")
+                                 End Sub)
     End Sub
 
     ''' <summary>
