@@ -395,6 +395,7 @@ Public Class MainForm
                                                    EthernetConnectForm.PortNumber)
     Catch ex As Exception
       MsgBox(ex.Message() + vbCrLf + "Open Ethernet Connection Failed")
+      StatusLabel.Text = "Disconnected"
       Return False
     End Try
 

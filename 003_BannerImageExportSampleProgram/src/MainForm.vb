@@ -466,7 +466,7 @@ Public Class MainForm
             If SaveAllActive Then
                 Try
                     ' For example, frame 42 with type 0 is saved as Frame_42.bmp in SaveAllPath.
-                    Image.Save(SaveAllPath & "\Frame_" & HeaderImageFrameNumber & If(HeaderImageType = 0, ".bmp", ".jpg"))
+                    Image.Save(Path.Combine(SaveAllPath, "Frame_" & HeaderImageFrameNumber & If(HeaderImageType = 0, ".bmp", ".jpg")))
 
                 Catch ex As Exception
                     ' Unchecking raises CheckedChanged, which clears SaveAllActive; returning
