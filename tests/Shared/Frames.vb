@@ -32,16 +32,16 @@ Public Module Frames
     End Function
 
     ''' <summary>
-    ''' The stand-in's image export, sending the given pictures from files.
+    ''' The stand-in's image export, sending the given pictures from files with header version 2.
     ''' </summary>
-    Public Function StandIn(ByVal HeaderVersion As Integer, ByVal ParamArray Pictures()() As Byte) As SensorStandIn.ImageExport
+    Public Function StandIn(ByVal ParamArray Pictures()() As Byte) As SensorStandIn.ImageExport
         Dim Files As New List(Of String)
         For Each Encoded As Byte() In Pictures
             Dim File As String = IO.Path.GetTempFileName()
             IO.File.WriteAllBytes(File, Encoded)
             Files.Add(File)
         Next
-        Return New SensorStandIn.ImageExport(0, Files, HeaderVersion, 50)
+        Return New SensorStandIn.ImageExport(0, Files, 2, 500)
     End Function
 
 End Module

@@ -46,7 +46,7 @@ Public MustInherit Class ViewerTests(Of Main As {Form, New})
 
     <Fact>
     Public Sub ConnectShowsEachFrameAndItsNumber()
-        Dim Sensor As SensorStandIn.ImageExport = Frames.StandIn(2, Bmp, Jpeg)
+        Dim Sensor As SensorStandIn.ImageExport = Frames.StandIn(Bmp, Jpeg)
         Viewer.WithForm(Of Main)(Sub(Form)
                                      Viewer.Connect(Form, Sensor.Port)
                                      Assert.Equal("Connected", Viewer.Status(Form))
