@@ -145,7 +145,7 @@ Public Class CommandChannelPort
                     ' Each byte becomes one Char, so multi-byte UTF-8 replies are not decoded.
                     CharIn = Convert.ToChar(If(Client IsNot Nothing, ClientStream.ReadByte(), Port.ReadByte()))
                     Response = (Response & CharIn)
-                    If (Response.ToUpper.EndsWith(EndOfFrame)) Then
+                    If (Response.ToUpper.EndsWith(EndOfFrame.ToUpper)) Then
                         NumFramesNeeded = (NumFramesNeeded - 1)
                         If (NumFramesNeeded <= 0) Then
                             Return True

@@ -103,6 +103,7 @@ Partial Public Class MainForm
         ' layout, because this handler can run only while ConnectSerialButton is enabled.
         If Dialog.ShowDialog <> Windows.Forms.DialogResult.OK Then
             StatusLabel.Text = "Disconnected"
+            Dialog.Dispose()
             Exit Sub
         End If
 
@@ -119,6 +120,7 @@ Partial Public Class MainForm
         Parity, _
         StopBits, _
         Dialog.EndOfFrameComboBox.Text)
+        Dialog.Dispose()
 
         'Change our current state according to our ability to connect.
         If PortOpenSuccess Then
@@ -146,6 +148,7 @@ Partial Public Class MainForm
         ' Cancelling leaves the disconnected layout in place and only restores the status text.
         If Dialog.ShowDialog <> Windows.Forms.DialogResult.OK Then
             StatusLabel.Text = "Disconnected"
+            Dialog.Dispose()
             Exit Sub
         End If
 
@@ -156,6 +159,7 @@ Partial Public Class MainForm
         Else
             SetDisconnectedState()
         End If
+        Dialog.Dispose()
 
     End Sub
 
@@ -310,9 +314,11 @@ Partial Public Class MainForm
         Dim TextToPrint As String
         Dim TextBCRToPrint As String
 
-        ' Finds the first end-of-frame in the reply. Adding its length on the next line gives the
-        ' index just past that terminator, which is where the first part ends.
+        ' Finds the first end-of-frame in the reply. Adding its length below gives the index just
+        ' past that terminator, which is where the first part ends. A reply with no terminator
+        ' counts as all one part, so it is logged on one line.
         EndOfFramePosition = Response.IndexOf(Connection.GetEndOfFrame())
+        If EndOfFramePosition < 0 Then EndOfFramePosition = Response.Length
         EndOfFramePosition += Connection.GetEndOfFrame.Length
 
 
