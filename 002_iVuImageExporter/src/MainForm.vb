@@ -123,6 +123,10 @@ Public Class MainForm
         ByVal e As System.EventArgs) Handles SaveImageLink.Click
 
     Dim saveFileDialog As New SaveFileDialog()
+    ' The frame shown at the click is the one saved, though more frames arrive while the dialog
+    ' is open.
+    Dim saveBytes() As Byte = ImageSaveBytes
+    Dim saveByteCount As ULong = ImageSaveByteCount
 
     saveFileDialog.Title = "Save Image To Disk"
     ' Type 0 is saved as BMP; any other type is saved as JPEG.
@@ -153,8 +157,11 @@ Public Class MainForm
                                         IO.FileAccess.Write, _
                                         IO.FileShare.None)
 
-    outputFile.Write(ImageSaveBytes, 0, CType(ImageSaveByteCount, Integer))
-    outputFile.Close()
+    Try
+      outputFile.Write(saveBytes, 0, CType(saveByteCount, Integer))
+    Finally
+      outputFile.Close()
+    End Try
 
   End Sub
 
@@ -272,6 +279,11 @@ Public Class MainForm
       HeaderVersion = reader.ReadUInt32()
       If (HeaderVersion <> 2) Then
         ' We are only compatible with version 2 image headers
+        reader.Close()
+        DisconnectFromSensor()
+
+        MsgBox("The sensor sent an image header version other than 2." & System.Environment.NewLine & _
+        "Please verify the sensor's configuration and connections to PC.")
         Return False
       End If
 
@@ -318,7 +330,7 @@ Public Class MainForm
       Return False ' Not enough bytes for a full image
     End If
 
-    Dim imageMemoryStream As New System.IO.MemoryStream(ImageDataBytes, IVU_IMAGE_EXPORT_HEADER_SIZE, CType(HeaderImageSizeBytes, Integer))
+    Dim imageMemoryStream As New System.IO.MemoryStream(CType(HeaderImageSizeBytes, Integer))
 
     ' Copy the image to the output buffer (this is to prevent the next image from
     ' overwriting the to-be saved buffer)
@@ -332,9 +344,11 @@ Public Class MainForm
     '----------------------------------------------
     '  Create the image and show it on the form
     '------------------------------------------------
+    imageMemoryStream.Position = 0
     Dim theImage As Image = System.Drawing.Image.FromStream(imageMemoryStream, True)
     ' The stream is left open because an image made by Image.FromStream reads from its stream for
-    ' as long as the image is in use.
+    ' as long as the image is in use. The image it replaces is released.
+    If ImageExportDisplayBox.Image IsNot Nothing Then ImageExportDisplayBox.Image.Dispose()
     ImageExportDisplayBox.Image = theImage
 
     ' D6 pads the frame number, for example 42 becomes "000042". This text is also used in the
@@ -383,6 +397,7 @@ Public Class MainForm
     Dim form As New EthernetConnectForm()
     Dim result As DialogResult
     result = form.ShowDialog()
+    form.Dispose()
 
     If result <> Windows.Forms.DialogResult.OK Then
       StatusLabel.Text = "Disconnected"

@@ -48,15 +48,17 @@ Public Module Viewer
 
     ''' <summary>
     ''' Clicks the save link, answers the save dialog with the file Path and returns the name the
-    ''' dialog first offered.
+    ''' dialog first offered. Meanwhile, where given, runs while the dialog is open.
     ''' </summary>
-    Public Function Save(ByVal Form As Form, ByVal LinkName As String, ByVal Path As String) As String
+    Public Function Save(ByVal Form As Form, ByVal LinkName As String, ByVal Path As String,
+                         Optional ByVal Meanwhile As Action = Nothing) As String
         Dim Offered As String = Nothing
         Ui.Answer("DialogForm", Sub(Dialog)
                                     Dim Name As ComboBox = Ui.AllControls(Dialog).OfType(Of ComboBox)().First(
                                         Function(Box) Box.GetType() Is GetType(ComboBox) AndAlso Box.DropDownStyle = ComboBoxStyle.DropDown)
                                     Offered = Name.Text
                                     Name.Text = Path
+                                    If Meanwhile IsNot Nothing Then Meanwhile()
                                     Ui.Press(Dialog, "Save")
                                 End Sub)
         Ui.Click(Ui.Find(Of LinkLabel)(Form, LinkName))

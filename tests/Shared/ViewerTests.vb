@@ -98,15 +98,18 @@ Public MustInherit Class ViewerTests(Of Main As {Form, New})
     End Sub
 
     <Fact>
-    Public Sub SaveImageWritesTheLastFramesBytes()
+    Public Sub SaveImageWritesTheShownFramesBytes()
         Dim Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         Fed(Sub(Form, Sensor)
                 Sensor.Send(Frames.Frame(2, 7, Bmp, 0))
                 Viewer.AwaitFrame(Form, Shown(7))
-                Assert.Equal("Frame_" & Shown(7) & ".bmp", Viewer.Save(Form, SaveLink, IO.Path.Combine(Folder, "a.bmp")))
+                ' Frame 8 arrives while the dialog that saves frame 7 is open.
+                Assert.Equal("Frame_" & Shown(7) & ".bmp", Viewer.Save(Form, SaveLink, IO.Path.Combine(Folder, "a.bmp"),
+                                                                  Sub()
+                                                                      Sensor.Send(Frames.Frame(2, 8, Jpeg, 1))
+                                                                      Viewer.AwaitFrame(Form, Shown(8))
+                                                                  End Sub))
                 Assert.Equal(Bmp, IO.File.ReadAllBytes(IO.Path.Combine(Folder, "a.bmp")))
-                Sensor.Send(Frames.Frame(2, 8, Jpeg, 1))
-                Viewer.AwaitFrame(Form, Shown(8))
                 Assert.Equal("Frame_" & Shown(8) & ".jpg", Viewer.Save(Form, SaveLink, IO.Path.Combine(Folder, "b.jpg")))
                 Assert.Equal(Jpeg, IO.File.ReadAllBytes(IO.Path.Combine(Folder, "b.jpg")))
             End Sub)

@@ -11,27 +11,20 @@ Public Class MainFormTests
         Return Number.ToString("D6")
     End Function
 
-    <Fact>
-    Public Sub AnotherHeaderVersionIsNotShown()
-        Fed(Sub(Form, Sensor)
-                Sensor.Send(Frames.Frame(1, 5, Bmp))
-                Idle()
-                Assert.Equal("0", Viewer.FrameNumber(Form))
-                Assert.Equal("Connected", Viewer.Status(Form))
-            End Sub)
-    End Sub
-
     <Theory>
-    <InlineData(0L)>
-    <InlineData(499937L)>
-    Public Sub AnImageSizeThatCannotFitDisconnectsWithAMessage(ByVal Size As Long)
+    <InlineData(1UI, -1L, "The sensor sent an image header version other than 2")>
+    <InlineData(2UI, 0L, "The sensor sent an image size that does not fit")>
+    <InlineData(2UI, 499937L, "The sensor sent an image size that does not fit")>
+    Public Sub AnotherVersionOrASizeThatCannotFitDisconnectsWithAMessage(ByVal Version As UInteger, ByVal Size As Long, ByVal Message As String)
         Fed(Sub(Form, Sensor)
                 Dim Messages As New List(Of String)
                 Ui.AnswerMessage(Messages)
-                Sensor.Send(Frames.Frame(2, 1, Bmp, 0, Size))
+                Sensor.Send(Frames.Frame(Version, 1, Bmp, 0, Size))
                 Assert.True(Ui.WaitFor(Function() Messages.Count > 0))
-                Assert.StartsWith("The sensor sent an image size that does not fit", Messages(0))
+                Assert.StartsWith(Message, Messages(0))
                 Assert.Equal("Disconnected", Viewer.Status(Form))
+                Assert.True(Sensor.ClientClosed())
+                Assert.Equal("0", Viewer.FrameNumber(Form))
             End Sub)
     End Sub
 
