@@ -218,6 +218,10 @@ Public Class MainForm
     Private Sub OnSaveImageLinkClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveCurrentImageLink.Click
         Dim SaveFileDialog As New SaveFileDialog
         SaveFileDialog.Title = "Save Image To Disk"
+        ' The frame shown at the click is the one saved, though more frames arrive while the
+        ' dialog is open.
+        Dim SaveBytes() As Byte = ImageSaveBytes
+        Dim SaveByteCount As ULong = ImageSaveByteCount
 
         ' The extension follows the last header's image type. The bytes are written unchanged, so
         ' the file is exactly the payload the sensor sent; for example, frame label 42 with type 0
@@ -234,13 +238,16 @@ Public Class MainForm
 
         If SaveFileDialog.ShowDialog() = DialogResult.OK Then
 
-            ' FileMode.Create replaces an existing file, and ImageSaveByteCount limits the write
-            ' to the last payload's length.
+            ' FileMode.Create replaces an existing file, and SaveByteCount limits the write to the
+            ' length of the payload shown at the click.
             Dim Stream As FileStream = File.Open(SaveFileDialog.FileName, FileMode.Create, FileAccess.Write, FileShare.None)
 
             'write the stored frame to a file on disk
-            Stream.Write(ImageSaveBytes, 0, CInt(ImageSaveByteCount))
-            Stream.Close()
+            Try
+                Stream.Write(SaveBytes, 0, CInt(SaveByteCount))
+            Finally
+                Stream.Close()
+            End Try
         End If
 
     End Sub
@@ -422,13 +429,13 @@ Public Class MainForm
             ' buffered and reads it in one call.
             Return True
 
-        ElseIf ImageByteCount < BANNER_IMAGE_EXPORT_HEADER_SIZE + ImageBytesNeeded Then
+        ElseIf ImageByteCount < BANNER_IMAGE_EXPORT_HEADER_SIZE + HeaderImageSizeBytes Then
 
 
             'The whole Image Export payload has NOT been received.
             'Update our ImageBytesNeeded variable to match how many
             'bytes are left to receive.
-            ImageBytesNeeded = BANNER_IMAGE_EXPORT_HEADER_SIZE + ImageBytesNeeded _
+            ImageBytesNeeded = BANNER_IMAGE_EXPORT_HEADER_SIZE + HeaderImageSizeBytes _
                                 - ImageByteCount
             ' For example, with a 1000-byte payload of which 600 arrived, the count is 664 and the
             ' need becomes 64 + 1000 - 664 = 400.
@@ -439,8 +446,7 @@ Public Class MainForm
             'The whole Image Export payload has been received.
             'Display it, and reset all of our variables in 
             'anticipation of another payload
-            Dim ImageStream As MemoryStream = New MemoryStream(ImageDataBytes, BANNER_IMAGE_EXPORT_HEADER_SIZE, _
-                                                               Convert.ToInt32(HeaderImageSizeBytes))
+            Dim ImageStream As MemoryStream = New MemoryStream(Convert.ToInt32(HeaderImageSizeBytes))
             ImageStream.Write(ImageDataBytes, BANNER_IMAGE_EXPORT_HEADER_SIZE, Convert.ToInt32(HeaderImageSizeBytes))
 
             'save the data retrieved from the stream for optional saving to disk
@@ -453,9 +459,11 @@ Public Class MainForm
 
 
 
+            ImageStream.Position = 0
             Dim Image As Image = image.FromStream(ImageStream, True)
 
-            ' Sets image in image box with each frame
+            ' Sets image in image box with each frame, releasing the one it replaces
+            If ImageExportDisplayBox.Image IsNot Nothing Then ImageExportDisplayBox.Image.Dispose()
             ImageExportDisplayBox.Image = Image
 
             ' This text also names files saved through the Save Current Image link.
@@ -522,10 +530,12 @@ Public Class MainForm
 
             '' revert to disconnected status
             StatusLabel.Text = "Disconnected"
+            ConnectionDialog.Dispose()
 
             Return False
 
         End If
+        ConnectionDialog.Dispose()
 
         Try
             ' Attempt to connect to ip address on port pulled from connection dialog
