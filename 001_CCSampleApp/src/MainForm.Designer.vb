@@ -290,7 +290,7 @@ Partial Class MainForm
     Friend WithEvents LinkGetHistoryMaxMatchCount As System.Windows.Forms.LinkLabel
     Friend WithEvents LabelGetSortHistory3 As System.Windows.Forms.Label
     Friend WithEvents Label107 As System.Windows.Forms.Label
-    Friend WithEvents LinkGetHistorySortPercent As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkGetHistoryMinSortPercent As System.Windows.Forms.LinkLabel
     Friend WithEvents LabelGetSortHistory4 As System.Windows.Forms.Label
     Friend WithEvents Label109 As System.Windows.Forms.Label
     Friend WithEvents LinkGetHistoryMaxSortPercent As System.Windows.Forms.LinkLabel
@@ -328,7 +328,7 @@ Partial Class MainForm
     Friend WithEvents LabelSetBCRInputBCRToolNameCompareMask As System.Windows.Forms.Label
     Friend WithEvents Label96 As System.Windows.Forms.Label
     Friend WithEvents Label340 As System.Windows.Forms.Label
-    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkSetBCRInputBCRToolNameCompareMask As System.Windows.Forms.LinkLabel
     Friend WithEvents TextBoxAreaResultCountToolName As System.Windows.Forms.TextBox
     Friend WithEvents LabelArea_Result_Count As System.Windows.Forms.Label
     Friend WithEvents TextBoxAreaResultMaxAreaToolName As System.Windows.Forms.TextBox

@@ -421,7 +421,7 @@ Partial Public Class MainForm
         Me.TabHistorySort.Controls.Add(Me.LabelSortHistoryMinCount)
         Me.TabHistorySort.Controls.Add(Me.LabelGetSortHistory3)
         Me.TabHistorySort.Controls.Add(Me.Label107)
-        Me.TabHistorySort.Controls.Add(Me.LinkGetHistorySortPercent)
+        Me.TabHistorySort.Controls.Add(Me.LinkGetHistoryMinSortPercent)
         Me.TabHistorySort.Controls.Add(Me.LabelGetSortHistory4)
         Me.TabHistorySort.Controls.Add(Me.Label109)
         Me.TabHistorySort.Controls.Add(Me.LinkGetHistoryMaxSortPercent)
@@ -605,15 +605,15 @@ Partial Public Class MainForm
         Me.Label107.TabIndex = 81
         Me.Label107.Text = ">>"
         '
-        'LinkGetHistorySortPercent
+        'LinkGetHistoryMinSortPercent
         '
-        Me.LinkGetHistorySortPercent.AutoSize = True
-        Me.LinkGetHistorySortPercent.Location = New System.Drawing.Point(10, 76)
-        Me.LinkGetHistorySortPercent.Name = "LinkGetHistorySortPercent"
-        Me.LinkGetHistorySortPercent.Size = New System.Drawing.Size(30, 13)
-        Me.LinkGetHistorySortPercent.TabIndex = 76
-        Me.LinkGetHistorySortPercent.TabStop = True
-        Me.LinkGetHistorySortPercent.Text = "send"
+        Me.LinkGetHistoryMinSortPercent.AutoSize = True
+        Me.LinkGetHistoryMinSortPercent.Location = New System.Drawing.Point(10, 76)
+        Me.LinkGetHistoryMinSortPercent.Name = "LinkGetHistoryMinSortPercent"
+        Me.LinkGetHistoryMinSortPercent.Size = New System.Drawing.Size(30, 13)
+        Me.LinkGetHistoryMinSortPercent.TabIndex = 76
+        Me.LinkGetHistoryMinSortPercent.TabStop = True
+        Me.LinkGetHistoryMinSortPercent.Text = "send"
         '
         'LabelGetSortHistory4
         '

@@ -191,7 +191,7 @@ Partial Class MainForm
         Me.LabelSortHistoryMinCount = New System.Windows.Forms.Label
         Me.LabelGetSortHistory3 = New System.Windows.Forms.Label
         Me.Label107 = New System.Windows.Forms.Label
-        Me.LinkGetHistorySortPercent = New System.Windows.Forms.LinkLabel
+        Me.LinkGetHistoryMinSortPercent = New System.Windows.Forms.LinkLabel
         Me.LabelGetSortHistory4 = New System.Windows.Forms.Label
         Me.Label109 = New System.Windows.Forms.Label
         Me.LinkGetHistoryMaxSortPercent = New System.Windows.Forms.LinkLabel
@@ -549,7 +549,7 @@ Partial Class MainForm
         Me.LabelSetBCRInputCompareMask = New System.Windows.Forms.Label
         Me.LabelGetBCRResultType = New System.Windows.Forms.Label
         Me.LinkSetBCRInputCompareMask = New System.Windows.Forms.LinkLabel
-        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
+        Me.LinkSetBCRInputBCRToolNameCompareMask = New System.Windows.Forms.LinkLabel
         Me.Label96 = New System.Windows.Forms.Label
         Me.LabelSetBCRInputBCRToolNameCompareMask = New System.Windows.Forms.Label
         Me.LabelGetBCRInputCompareData = New System.Windows.Forms.Label

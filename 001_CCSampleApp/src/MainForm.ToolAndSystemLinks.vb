@@ -264,10 +264,9 @@ Partial Public Class MainForm
 #End Region
 #Region "Set BCR Input BCR ToolName CompareMask"
     ''' <summary>
-    ''' This handler is wired to the LinkLabel1 control, so renaming or removing that control breaks
-    ''' the link. It sends the compare-mask command label followed by the mask text.
+    ''' Sends the compare-mask command label followed by the mask text.
     ''' </summary>
-    Private Sub LinkSetBCRInputBCRToolNameCompareMask_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LinkSetBCRInputBCRToolNameCompareMask_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkSetBCRInputBCRToolNameCompareMask.LinkClicked
         ' Chr(34) is the double-quote character, so the mask is sent wrapped in quotes, with one
         ' space after the label. Example: label "S" and mask "12?4" give S "12?4". The mask text
         ' is not trimmed, so spaces inside the box end up inside the quotes.

@@ -542,7 +542,7 @@ Partial Class MainForm
         Me.ToolsBarcodeTab.Controls.Add(Me.LinkSetBCRInputCompareData)
         Me.ToolsBarcodeTab.Controls.Add(Me.Label45)
         Me.ToolsBarcodeTab.Controls.Add(Me.LabelSetBCRInputCompareData)
-        Me.ToolsBarcodeTab.Controls.Add(Me.LinkLabel1)
+        Me.ToolsBarcodeTab.Controls.Add(Me.LinkSetBCRInputBCRToolNameCompareMask)
         Me.ToolsBarcodeTab.Controls.Add(Me.Label96)
         Me.ToolsBarcodeTab.Controls.Add(Me.LabelSetBCRInputBCRToolNameCompareMask)
         Me.ToolsBarcodeTab.Location = New System.Drawing.Point(4, 22)
@@ -719,15 +719,15 @@ Partial Class MainForm
         Me.LinkSetBCRInputCompareMask.TabStop = True
         Me.LinkSetBCRInputCompareMask.Text = "send"
         '
-        'LinkLabel1
+        'LinkSetBCRInputBCRToolNameCompareMask
         '
-        Me.LinkLabel1.AutoSize = True
-        Me.LinkLabel1.Location = New System.Drawing.Point(10, 73)
-        Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(30, 13)
-        Me.LinkLabel1.TabIndex = 52
-        Me.LinkLabel1.TabStop = True
-        Me.LinkLabel1.Text = "send"
+        Me.LinkSetBCRInputBCRToolNameCompareMask.AutoSize = True
+        Me.LinkSetBCRInputBCRToolNameCompareMask.Location = New System.Drawing.Point(10, 73)
+        Me.LinkSetBCRInputBCRToolNameCompareMask.Name = "LinkSetBCRInputBCRToolNameCompareMask"
+        Me.LinkSetBCRInputBCRToolNameCompareMask.Size = New System.Drawing.Size(30, 13)
+        Me.LinkSetBCRInputBCRToolNameCompareMask.TabIndex = 52
+        Me.LinkSetBCRInputBCRToolNameCompareMask.TabStop = True
+        Me.LinkSetBCRInputBCRToolNameCompareMask.Text = "send"
         '
         'Label96
         '

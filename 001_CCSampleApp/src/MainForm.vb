@@ -189,7 +189,7 @@ Partial Public Class MainForm
     ''' Empties the log and disables its own link. HandleSendCommand enables the link again on the
     ''' next send.
     ''' </summary>
-    Private Sub LinkClearHistory_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkClearCommunicationLog.LinkClicked
+    Private Sub LinkClearCommunicationLog_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkClearCommunicationLog.LinkClicked
 
         CommunicationLogTextBox.Text = ""
         LinkClearCommunicationLog.Enabled = False
@@ -361,7 +361,7 @@ Partial Public Class MainForm
     ''' sent. Because the text goes through the combo box, it also joins the history list on
     ''' success.
     ''' </summary>
-    Private Sub GetInfoCompanyName_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkGetInfoCompanyName.LinkClicked
+    Private Sub LinkGetInfoCompanyName_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkGetInfoCompanyName.LinkClicked
 
         CommandComboBox.Text = LabelGetInfoCompanyName.Text
         HandleSendCommand(False)
@@ -871,7 +871,7 @@ Partial Public Class MainForm
     ''' Uses the third sort-history prefix with the minimum-percent suffix and the
     ''' TextBoxSortHistoryNameMinPercent box.
     ''' </summary>
-    Private Sub LinkGetHistoryMinSortPercent_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkGetHistorySortPercent.LinkClicked
+    Private Sub LinkGetHistoryMinSortPercent_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkGetHistoryMinSortPercent.LinkClicked
 
         Dim PassedToolName As String
 
